@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Microsoft.Win32
 Public Class MainWindow
 	Private Sub MainWindow_Loaded(sender As Object, e As RoutedEventArgs) Handles Me.Loaded
 		' Mid is 1-based, so this reads characters 5-8; CDbl throws on non-numeric text.
